@@ -1,0 +1,139 @@
+Module AchievementsModule
+
+    ''' <summary>
+    ''' Loads the current character's export into AchievementsList and the raw tab. A missing file
+    ''' leaves the list empty, which the tree loader treats as nothing to show.
+    ''' </summary>
+    Public Sub LoadAchievementsRawTextBox()
+        Dim achFilePath As String
+
+        ' The server part is lower-cased, so name "Abc" on server "Xyz" gives
+        ' "Abc_xyz-Achievements.txt" in the game folder.
+        achFilePath = EQFolderLocation & "\" & CharacterName(CharacterToShow) & "_" & LCase(CharacterServer(CharacterToShow)) & "-Achievements.txt"
+
+        If System.IO.File.Exists(achFilePath) Then
+
+            'change the achievements tab page name: charactername_server-achievements.txt - date modified
+            Dim fi = My.Computer.FileSystem.GetFileInfo(achFilePath)
+            MainForm.RawAchTabPage.Text = CharacterName(CharacterToShow) & "_" & LCase(CharacterServer(CharacterToShow)) & "-Achievements.txt " & fi.LastWriteTime
+
+            ' Cleared first so a reload or character switch does not append to the previous lines.
+            AchievementsList.Clear()
+
+            'load file data and put into list by lines
+            AchievementsList.AddRange(System.IO.File.ReadAllLines(achFilePath))
+
+            'load arraylist into rawach
+            MainForm.RawAchTextBox.Text = String.Join(vbNewLine, AchievementsList.ToArray)
+
+        Else
+            MainForm.RawAchTextBox.Text = "The file " & achFilePath & " cannot be found."
+            MainForm.RawAchTabPage.Text = CharacterName(CharacterToShow) & "_" & LCase(CharacterServer(CharacterToShow)) & "-Achievements.txt (not found)"
+            AchievementsList.Clear()
+        End If
+
+    End Sub
+
+    Public Sub LoadTreeViewAchievements()
+
+        If AchievementsList.Count = 0 Then
+            MainForm.AchievementsTreeView.Nodes.Clear()
+        Else
+
+            DialogLoading.Show()
+            DialogLoading.LoadingProgressBar.Value = 10
+            ' Paired with EndUpdate below; without it the tree redraws on every added node.
+            MainForm.AchievementsTreeView.BeginUpdate()
+            MainForm.AchievementsTreeView.Nodes.Clear()
+            DialogLoading.LoadingProgressBar.Value = 20
+
+            Dim titletheme As String = "firstword"
+            Dim titlecategory As String = "secondword"
+            Dim pretitletheme As String = "prefirstword"
+            Dim pretitlecategory As String = "presecondword"
+            Dim firstnode As Boolean = False
+            Dim nodecounter As Integer = 0
+            Dim maintheme As TreeNode = Nothing
+            Dim secondvatheme As TreeNode = Nothing
+            Dim firstvadetail As TreeNode = Nothing
+            Dim iconindex As Integer
+            Dim detaillength As Integer
+            Dim detailspace As String
+
+            DialogLoading.LoadingProgressBar.Value = 30
+            For counter As Integer = 0 To AchievementsList.Count - 1
+
+                'identify text within | index | title level 0/1
+                Dim idxtitle As String = AchievementsList(counter).Substring(0, 2)
+                Dim idxtitle3 As String = AchievementsList(counter).Substring(0, 3)
+
+                If idxtitle <> "C" & Chr(9) And idxtitle <> "I" & Chr(9) And idxtitle <> "L" & Chr(9) Then
+
+                    'populating level 0 and level 1
+
+                    Dim separatorPos As Integer = AchievementsList(counter).IndexOf(":")
+                    titletheme = AchievementsList(counter).Substring(0, separatorPos)
+                    titlecategory = AchievementsList(counter).Substring(separatorPos + 2)
+                    separatorPos = 0
+
+                    ' A new root is added only when the theme differs from the previous header, so
+                    ' consecutive headers of one theme share a root.
+                    If titletheme <> pretitletheme Then
+                        maintheme = MainForm.AchievementsTreeView.Nodes.Add(titletheme.Trim, titletheme.Trim)
+                        pretitletheme = titletheme
+                    End If
+
+                    If titlecategory <> pretitlecategory Then
+                        secondvatheme = maintheme.Nodes.Add(titlecategory.Trim, titlecategory.Trim)
+                        pretitlecategory = titlecategory
+                    End If
+
+                Else
+
+                    'level 2 to x+1 DETAILS 
+
+                    detaillength = Len(AchievementsList(counter).Substring(3))
+
+                    If detaillength > 100 Then
+                        detaillength = 100
+                    End If
+                    detailspace = Space(110 - detaillength)
+
+                    'determine iconindex
+                    Select Case idxtitle
+                        Case "C" & Chr(9)
+
+                            iconindex = 2
+                        Case "I" & Chr(9)
+                            iconindex = 3
+                        Case "L" & Chr(9)
+                            iconindex = 4
+                    End Select
+
+                    'logic to populate level 2 to x+1 - DETAILS
+                    If idxtitle & Chr(9) = idxtitle3 Then
+                        If firstnode = False Then
+                            ' Remove(0, 1) drops the letter and Trim drops the tabs; the result is
+                            ' used as both key and text.
+                            Dim leaf1 As TreeNode = firstvadetail.Nodes.Add(AchievementsList(counter).Remove(0, 1).Trim, AchievementsList(counter).Remove(0, 1).Trim, iconindex)
+                            ' Keeps the same icon when the node is selected.
+                            leaf1.SelectedImageIndex = leaf1.ImageIndex
+                        End If
+                    Else
+                        ' Needs a header line earlier in the file to have created secondvatheme.
+                        firstvadetail = secondvatheme.Nodes.Add(AchievementsList(counter).Remove(0, 1).Trim, AchievementsList(counter).Remove(0, 1).Trim, iconindex)
+                        firstvadetail.SelectedImageIndex = firstvadetail.ImageIndex
+                        firstnode = False
+                        nodecounter = nodecounter + 1
+                    End If
+                End If
+
+            Next
+            MainForm.AchievementsTreeView.EndUpdate()
+            DialogLoading.Close()
+        End If
+
+    End Sub
+
+
+End Module

@@ -1,0 +1,51 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents FileToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As ToolStripSeparator
+    Friend WithEvents menuitemExit As ToolStripMenuItem
+    Friend WithEvents OpenFileDialogIRE As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetEverQuestFolderLocationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFileDialogSetEQFolder As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents EQFolderBrowserDialog As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetupHelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddEditCharactersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabControlInventory As System.Windows.Forms.TabControl
+    Friend WithEvents C1TabPage As System.Windows.Forms.TabPage
+    Friend WithEvents TabControlCharacter1 As System.Windows.Forms.TabControl
+    Friend WithEvents C1RawInvTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents C1WornTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents AllItemsTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents DataSet1 As EverQuest_Inventory_Report.DataSet1
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents C1RawRETabPage As System.Windows.Forms.TabPage
+    Friend WithEvents ReloadoutputFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DataGridViewAllItems As System.Windows.Forms.DataGridView
+    Friend WithEvents LicenseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WornDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents iniFolderBrowserDialog As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents TextBoxSearch As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonSearch As System.Windows.Forms.Button
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButtonCharacter1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripContainer1 As System.Windows.Forms.ToolStripContainer
+    Friend WithEvents ToolStripButtonCharacter2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCharacter3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCharacter4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCharacter5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCharacter6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCharacter7 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCharacter8 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCharacter9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCharacter10 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCharacter11 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCharacter12 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCharacter13 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCharacter14 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ButtonAllItems As System.Windows.Forms.Button
+End Class

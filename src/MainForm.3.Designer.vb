@@ -1,0 +1,67 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelNumberOfRows As System.Windows.Forms.Label
+    Friend WithEvents LabelNumberOfItems As System.Windows.Forms.Label
+    Friend WithEvents ExportImportSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckBoxExactMatch As System.Windows.Forms.CheckBox
+    Friend WithEvents FilterByCharButton As System.Windows.Forms.Button
+    Friend WithEvents LabelFilterState As System.Windows.Forms.Label
+    Friend WithEvents AchievementsTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents RawAchTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents CharacterInventoryTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AchSearchResultsGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents RETextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RawAchTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Check4UpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemLucyRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents URLChoiceGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ItemMageloRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents ShowHideIDButton As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C1LucyItemLink As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents C1WornMageloItemLink As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C1Slot1LucyLink As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents C1WornMageloSlot1Link As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C1Slot2LucyLink As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents C1Slot2MageloLink As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C1Aug3LucyLink As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents C1Aug3MageloLink As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents ColumnSlot3Augmentation As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot4ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C1Aug4LucyLink As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents C1Aug4MageloLink As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents ColumnSlot5Augmentation As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot5ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C1Aug5LucyLink As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents C1Aug5MageloLink As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents ColumnSlot6Augmentation As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot6ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C1Aug6LucyLink As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents C1Aug6MageloLink As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Link_Button As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents MageloButton As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Server As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TestButton As System.Windows.Forms.Button
+    Friend WithEvents AchieveTableLayoutPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents AchievementsTreeView As System.Windows.Forms.TreeView
+    Friend WithEvents AchievementsSearchResultsTextBox As System.Windows.Forms.TextBox
+
+End Class

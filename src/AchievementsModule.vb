@@ -135,5 +135,81 @@ Module AchievementsModule
 
     End Sub
 
+    ''' <summary>
+    ''' Fills AchieveDataTable from AchievementsList, read as LoadTreeViewAchievements reads it: a
+    ''' row for each achievement and each objective, with its path "Theme\Category\Achievement" or
+    ''' "Theme\Category\Achievement\Objective", its name, and COMPLETED 1 for a "C" line, else 0.
+    ''' </summary>
+    Public Sub AchieveDataTableLoad()
+        Dim titletheme As String = ""
+        Dim titlecategory As String = ""
+        Dim achievement As String = ""
+
+        AchieveDataTable.Clear()
+        For Each AchieveLine As String In AchievementsList
+            Dim idxtitle As String = AchieveLine.Substring(0, 2)
+
+            If idxtitle <> "C" & Chr(9) And idxtitle <> "I" & Chr(9) And idxtitle <> "L" & Chr(9) Then
+                Dim separatorPos As Integer = AchieveLine.IndexOf(":")
+                titletheme = AchieveLine.Substring(0, separatorPos).Trim
+                titlecategory = AchieveLine.Substring(separatorPos + 2).Trim
+            Else
+                Dim detail As String = AchieveLine.Remove(0, 1).Trim
+                If idxtitle & Chr(9) = AchieveLine.Substring(0, 3) Then
+                    AchieveDataTablePath = titletheme & "\" & titlecategory & "\" & achievement & "\" & detail
+                Else
+                    achievement = detail
+                    AchieveDataTablePath = titletheme & "\" & titlecategory & "\" & achievement
+                End If
+                AchieveDataTable.Rows.Add(AchieveDataTablePath, detail, If(idxtitle = "C" & Chr(9), 1, 0))
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Puts each theme, the first word of the paths, as a root node of the tree.
+    ''' </summary>
+    Public Sub InitialDynamicTree()
+        MainForm.AchievementsTreeView.Nodes.Clear()
+        For Each AchieveRow As DataRow In AchieveDataTable.Rows
+            AchPathFirstWord = AchieveRow("PATH").ToString.Split("\"c)(0)
+            If Not MainForm.AchievementsTreeView.Nodes.ContainsKey(AchPathFirstWord) Then
+                MainForm.AchievementsTreeView.Nodes.Add(AchPathFirstWord, AchPathFirstWord)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Splits a node path into NodeFirstWord, NodeSecondWord and NodeThirdWord, "" where missing.
+    ''' </summary>
+    Public Sub NodePathWords(path As String)
+        Dim Words() As String = (path & "\\").Split("\"c)
+        NodeFirstWord = Words(0)
+        NodeSecondWord = Words(1)
+        NodeThirdWord = Words(2)
+    End Sub
+
+    ''' <summary>
+    ''' Adds under the selected node, once each, the next path word of every row whose path begins
+    ''' with the node's words (NodePathWords has split them).
+    ''' </summary>
+    Public Sub LoadAchieveTreeChild()
+        Dim ParentNode As TreeNode = MainForm.AchievementsTreeView.SelectedNode
+        Dim NodeWords() As String = {NodeFirstWord, NodeSecondWord, NodeThirdWord}
+        Dim Depth As Integer = ParentNode.Level + 1
+
+        If Depth > NodeWords.Length Then Exit Sub
+        For Each AchieveRow As DataRow In AchieveDataTable.Rows
+            Dim PathWords() As String = (AchieveRow("PATH").ToString & "\\\").Split("\"c)
+            AchPathFirstWord = PathWords(0)
+            AchPathSecondWord = PathWords(1)
+            AchPathThirdWord = PathWords(2)
+            AchPathFourthWord = PathWords(3)
+            Dim ChildWord As String = PathWords(Depth)
+            If ChildWord <> "" AndAlso PathWords.Take(Depth).SequenceEqual(NodeWords.Take(Depth)) AndAlso Not ParentNode.Nodes.ContainsKey(ChildWord) Then
+                ParentNode.Nodes.Add(ChildWord, ChildWord)
+            End If
+        Next
+    End Sub
 
 End Module

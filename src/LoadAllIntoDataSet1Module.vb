@@ -97,5 +97,43 @@ Public Sub LoadAll()
     Next
 End Sub
 
+Public Sub LoadRealEstate()
+    ' Loads the real estate file of each set character into DataSet1, beside its inventory. Each
+    '   line after the header holds, between tabs: real estate name, owner, location, item name,
+    '   item ID and count.
+
+    Dim DSR As DataSet1.ItemsRow
+    Dim FieldsArray() As String         ' Holds the fields read from a line.
+    Dim FileNum As Integer
+
+    For FileNum = 1 To 14
+        Dim RealEstateFile As String = EQFolderLocation & "\" & CharacterName(FileNum) & "_" & LCase(CharacterServer(FileNum)) & "-RealEstate.txt"
+        If CharacterName(FileNum) <> "" AndAlso System.IO.File.Exists(RealEstateFile) Then
+            Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(RealEstateFile)
+                MyReader.TextFieldType = FieldType.Delimited
+                MyReader.Delimiters = New String() {vbTab}
+                MyReader.ReadLine()             ' The header line
+                While Not MyReader.EndOfData
+                    Try
+                        FieldsArray = MyReader.ReadFields()
+                        DSR = MainForm.DataSet1.Items.NewItemsRow()
+                        DSR.FileName = CharacterName(FileNum) & " (Real Estate)"
+                        DSR.Server = CharacterServer(FileNum)
+                        DSR.REName = FieldsArray(0)
+                        DSR.REOwner = FieldsArray(1)
+                        DSR.Location = FieldsArray(2)
+                        DSR.Name = FieldsArray(3)
+                        DSR.ID = FieldsArray(4)
+                        DSR.Count = CShort(FieldsArray(5))
+                        MainForm.DataSet1.Items.Rows.Add(DSR)
+                    Catch exMalFormedLine As MalformedLineException
+                        MsgBox("Line " & exMalFormedLine.Message & " is invalid.  Skipping")
+                    End Try
+                End While
+            End Using
+        End If
+    Next
+End Sub
+
 
 End Module

@@ -14,7 +14,7 @@ Public Class AllItemsFilterForm
         Close()
     End Sub
     Private Sub ButtonFilterUncheckAll_Click(sender As Object, e As EventArgs) Handles ButtonFilterUncheckAll.Click
-        For Each i As Integer In CheckedListBoxCharFilter.CheckedIndices
+        For Each i As Integer In CheckedListBoxCharFilter.CheckedIndices.Cast(Of Integer).ToList
             CheckedListBoxCharFilter.SetItemCheckState(i, CheckState.Unchecked)
         Next i
     End Sub

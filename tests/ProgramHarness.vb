@@ -18,18 +18,21 @@ Friend Module ProgramHarness
 
     ''' <summary>
     ''' Runs Action on the UI thread. Each modal dialog that it opens, in turn, is handed to the
-    ''' next of Answers on the UI thread, which closes it.
+    ''' next of Answers on the UI thread, which closes it or opens the next dialog.
     ''' </summary>
     Public Sub Run(Action As Action, ParamArray Answers() As Action(Of Form))
         If Marshaller Is Nothing Then StartUIThread()
-        Dim Result As IAsyncResult = Marshaller.BeginInvoke(Action)
+        Dim Results As New List(Of IAsyncResult) From {Marshaller.BeginInvoke(Action)}
+        Dim Answered As New List(Of Form)
         For Each Answer As Action(Of Form) In Answers
-            Dim Dialog As Form = WaitFor(Function() Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal))
-            Marshaller.Invoke(Sub() Answer(Dialog))
-            WaitFor(Function() If(Dialog.Visible, Nothing, Dialog))
+            Dim Dialog As Form = WaitFor(Function() Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso Not Answered.Contains(f)))
+            Answered.Add(Dialog)
+            Results.Add(Marshaller.BeginInvoke(Sub() Answer(Dialog)))
         Next
-        If Not Result.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("The program is still waiting, perhaps on a dialog that no answer closed.")
-        Marshaller.EndInvoke(Result)
+        For Each Result As IAsyncResult In Results
+            If Not Result.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("The program is still waiting, perhaps on a dialog that no answer closed.")
+            Marshaller.EndInvoke(Result)
+        Next
     End Sub
 
     Private Function WaitFor(Of T As Class)(Found As Func(Of T)) As T

@@ -156,6 +156,35 @@ Public Class StartupTests
     End Sub
 
     <Fact>
+    Public Sub FirstRunWizardImportsSettingsAndEnds()
+        ' Job 5 from the first-run wizard: an import of exported settings ends the setup as done.
+        Dim Folder As String = TwoCharacterFolder()
+        Dim SettingsFile As String = Path.Combine(Folder, "settings.txt")
+        File.WriteAllLines(SettingsFile, {"EQFolderLocation," & Folder, "ShowSetupHelp,False", "CharacterName,Alice", "CharacterServerName,Test", "CharacterName,Bob", "CharacterServerName,Tunare"})
+        SetSettings(Folder, "Alice,Test")
+        Start()
+        SetSettings("")
+        Dim ExportShown As Boolean = True
+        Run(Sub() CheckFolderSet(),
+            Sub(Wizard) ClickButton(Wizard, "Import Settings..."),
+            Sub(ExportImport)
+                ExportShown = CType(ExportImport, ExportImportForm).ButtonExportSettings.Visible
+                ClickButton(ExportImport, "Import Settings...")
+            End Sub,
+            Sub(OpenDialog) ChooseFile(OpenDialog, SettingsFile),
+            Sub(Message) ClickButton(Message, "OK"))
+
+        Assert.False(ExportShown)
+        Run(Sub()
+                Assert.False(ExitEQIR)
+                Assert.Equal(Folder, EQFolderLocation)
+                Assert.Equal(2, TotalNumberOfCharacters)
+                Assert.Equal("Bob", Main.ToolStripButtonCharacter2.Text)
+                Assert.False(Forms.SetupWizardDialog1.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AddAndRemoveCharacters()
         ' Job 3: Tools › Add / Remove Characters saves the list in order, with no gaps, and loads it.
         SetSettings(TwoCharacterFolder(), "Alice,Test", "Carl,Test")

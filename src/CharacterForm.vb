@@ -8,8 +8,11 @@ Public Class CharacterForm
         ' Filled each time the form is shown, so that what a Cancel left behind is gone.
         If Visible Then
             CharacterDataGridView.Rows.Clear()
+            ' An exported settings file holds all 14 slots, so an import can leave empty names.
             For i As Integer = 0 To My.Settings.CharacterNames.Count - 1
-                CharacterDataGridView.Rows.Add(My.Settings.CharacterNames(i), If(i < My.Settings.CharacterServers.Count, My.Settings.CharacterServers(i), ""))
+                If My.Settings.CharacterNames(i) <> "" Then
+                    CharacterDataGridView.Rows.Add(My.Settings.CharacterNames(i), If(i < My.Settings.CharacterServers.Count, My.Settings.CharacterServers(i), ""))
+                End If
             Next
         End If
     End Sub

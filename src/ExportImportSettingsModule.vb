@@ -133,7 +133,7 @@ Module ExportImportSettingsModule
                             If CharacterServerNameIsNext = True Then
                                 ServerCounter += 1
                                 CharacterServer(ServerCounter - 1) = LineInputValue
-                                My.Settings.CharacterServers.Add(CharacterServer(NameCounter - 1))
+                                My.Settings.CharacterServers.Add(CharacterServer(ServerCounter - 1))
                                 CharacterServerNameIsNext = False
                             End If
                             If LineInputValue = "CharacterServerName" Then

@@ -48,15 +48,20 @@ Friend Module ProgramHarness
         Dim Ready As New System.Threading.ManualResetEvent(False)
         Dim UIThread As New System.Threading.Thread(
             Sub()
-                Marshaller = New Control
-                Marshaller.CreateControl()
-                Ready.Set()
+                Try
+                    Dim UIControl As New Control
+                    UIControl.CreateControl()
+                    Marshaller = UIControl
+                Finally
+                    Ready.Set()
+                End Try
                 Application.Run()
             End Sub)
         UIThread.IsBackground = True
         UIThread.SetApartmentState(System.Threading.ApartmentState.STA)
         UIThread.Start()
         Ready.WaitOne()
+        If Marshaller Is Nothing Then Throw New InvalidOperationException("Windows Forms could not start: no display?")
     End Sub
 
     ''' <summary>

@@ -43,7 +43,8 @@ Module StartupModule
     Public Sub CheckCharacterSet()
         If My.Settings.CharacterNames.Count = 0 Then
             MessageBox.Show("No characters have been set. Add your characters and their servers in the next window.", "No Characters Found", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            CharacterForm.ShowDialog()
+            ' OK in the characters window has loaded them already.
+            If CharacterForm.ShowDialog() = DialogResult.OK Then Exit Sub
         End If
         Loading()
     End Sub

@@ -81,6 +81,8 @@ Module AchievementsModule
                     If titletheme <> pretitletheme Then
                         maintheme = MainForm.AchievementsTreeView.Nodes.Add(titletheme.Trim, titletheme.Trim)
                         pretitletheme = titletheme
+                        ' The new root needs a category node of its own, even one of the same name.
+                        pretitlecategory = "presecondword"
                     End If
 
                     If titlecategory <> pretitlecategory Then

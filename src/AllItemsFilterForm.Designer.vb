@@ -18,7 +18,15 @@ Partial Class AllItemsFilterForm
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Protected Overrides Property DoubleBuffered As Boolean = True
+    Protected Overrides Property DoubleBuffered As Boolean
+        Get
+            Return MyBase.DoubleBuffered
+        End Get
+        Set(value As Boolean)
+            ' Hands the value on, so the base control styles are set and the buffering takes effect.
+            MyBase.DoubleBuffered = value
+        End Set
+    End Property
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -260,6 +268,7 @@ Partial Class AllItemsFilterForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.ButtonClose
         Me.ClientSize = New System.Drawing.Size(576, 646)
+        Me.DoubleBuffered = True
         Me.Controls.Add(Me.ButtonRemoveClose)
         Me.Controls.Add(Me.GroupBoxInclude)
         Me.Controls.Add(Me.GroupBoxCheckedListBoxCharFilter)

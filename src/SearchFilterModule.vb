@@ -10,9 +10,9 @@ Module SearchFilterModule
     ''' button and the row and item counts.
     ''' </summary>
     Public Sub SearchAndFilter()
-        ' Single quotes are doubled for the filter expression, and the closing quote is part of
-        ' this string. So "Gourd" becomes name like '*Gourd*', which also matches "Gourd's Boots".
-        Dim sstring As String = "*" & VB.Replace(MainForm.TextBoxSearch.Text.Trim, "'", "''") & "*'"
+        ' Single quotes are doubled for the filter expression, and the closing quote is added to
+        ' sstring below. So "Gourd" becomes name like '*Gourd*', which also matches "Gourd's Boots".
+        Dim sstring As String = MainForm.TextBoxSearch.Text.Trim.Replace("'", "''")
         Dim exactsstring As String = VB.Replace(MainForm.TextBoxSearch.Text.Trim, "'", "''") & "'"
 
         '*************************************************************************************************
@@ -24,9 +24,10 @@ Module SearchFilterModule
         'This is to accomidate searching Gourd for Gourd's Backpack & Gourd's Boots
         'All items with these names are in the database as "Gourd's Backpack"
 
-        sstring = sstring.Replace("[", "[[]")
-        ' In a LIKE pattern a bracket opens an escape, so a literal [ is written as [[].
-        exactsstring = exactsstring.Replace("[", "[[]")
+        sstring = "*" & sstring.Replace("[", "[[]").Replace("*", "[*]").Replace("%", "[%]") & "*'"
+        ' In a LIKE pattern a bracket opens an escape, so a literal [ is written as [[], and a
+        ' typed * or % as [*] or [%], as those are wildcards that may stand only at the ends.
+        exactsstring = exactsstring.Replace("[", "[[]").Replace("*", "[*]").Replace("%", "[%]")
 
         ' With no wildcards, LIKE matches only the whole name.
         If MainForm.CheckBoxExactMatch.Checked = True Then

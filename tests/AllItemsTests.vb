@@ -38,8 +38,13 @@ Public Class AllItemsTests
                 Assert.Equal("Rows: 2 / 9", Main.LabelNumberOfRows.Text)
                 Assert.Equal("Items: 25 / 33", Main.LabelNumberOfItems.Text)
                 Assert.True(Main.ButtonSearch.Enabled)
+                ' An asterisk or percent sign in the text is searched for as itself.
+                Main.TextBoxSearch.Text = "Iron*Helm 100%"
+                Assert.Equal(0, Main.BindingSource1.Count)
 
                 Main.CheckBoxExactMatch.Checked = True
+                Assert.Equal(0, Main.BindingSource1.Count)
+                Main.TextBoxSearch.Text = "brea"
                 Assert.Equal(0, Main.BindingSource1.Count)
                 Main.TextBoxSearch.Text = "Iron Helm"
                 Assert.Equal(1, Main.BindingSource1.Count)

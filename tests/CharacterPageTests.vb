@@ -98,7 +98,7 @@ Public Class CharacterPageTests
     <Fact>
     Public Sub AchievementsTabBuildsTheTreeAndCollapseAllFoldsIt()
         ' Job 10: the Achievements tab builds the tree, themes to objectives, with their icons.
-        StartWithAchievements()
+        Dim Folder As String = StartWithAchievements()
         Run(Sub()
                 Main.ToolStripButtonCharacter1.PerformClick()
                 Main.TabControlCharacter1.SelectedTab = Main.AchievementsTabPage
@@ -119,6 +119,12 @@ Public Class CharacterPageTests
                 Main.ToolStripButtonCharacter2.PerformClick()
                 Assert.Equal(0, Tree.Nodes.Count)
                 Assert.Equal("Bob_tunare-Achievements.txt (not found)", Main.RawAchTabPage.Text)
+
+                ' A new theme gets its own category node even when the category name repeats.
+                WriteOutputFile(Folder, "Bob_tunare-Achievements.txt", "General: Hunting", "C|Find a trail", "Combat: Hunting", "L|Slay the dragon")
+                Main.ToolStripButtonCharacter2.PerformClick()
+                Assert.Equal({"Find a trail"}, Tree.Nodes("General").Nodes("Hunting").Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+                Assert.Equal({"Slay the dragon"}, Tree.Nodes("Combat").Nodes("Hunting").Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
             End Sub)
     End Sub
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 12 to 15: the All Items grid, its search and filter, and the Help menu's About and License.
+''' The All Items grid, its search and filter, and the Help menu's About and License.
 ''' </summary>
 Public Class AllItemsTests
 
@@ -11,7 +11,7 @@ Public Class AllItemsTests
 
     <Fact>
     Public Sub AllItemsShowsEveryItemWithRowAndItemCounts()
-        ' Job 12: the All Items button shows every character's items with their counts.
+        ' The All Items button shows every character's items with their counts.
         ShowAllItems()
         Run(Sub()
                 Assert.Same(Main.AllItemsTabPage, Main.TabControlInventory.SelectedTab)
@@ -30,7 +30,7 @@ Public Class AllItemsTests
 
     <Fact>
     Public Sub SearchMatchesPartOfANameOrTheExactNameAndClears()
-        ' Job 13: the search box, Exact Match and the clear button.
+        ' The search box, Exact Match and the clear button.
         ShowAllItems()
         Run(Sub()
                 Main.TextBoxSearch.Text = "brea"
@@ -59,7 +59,7 @@ Public Class AllItemsTests
 
     <Fact>
     Public Sub FilterByCharacterAndPlaceThenRemoveIt()
-        ' Job 14: the filter window: characters and places, check / uncheck all, remove filter.
+        ' The filter window: characters and places, check / uncheck all, remove filter.
         ShowAllItems()
         Run(Sub() Main.FilterByCharButton.PerformClick(),
             Sub(Dialog)
@@ -96,7 +96,7 @@ Public Class AllItemsTests
 
     <Fact>
     Public Sub AboutAndLicenseShowTheProgramsInformation()
-        ' Job 15: Help › About shows the assembly's title, version and copyright; Help › License the notice.
+        ' Help › About shows the assembly's title, version and copyright; Help › License the notice.
         SetSettings(StartupTests.TwoCharacterFolder(), "Alice,Test")
         Start()
         Dim About As String = ""

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 7, 8, 10 and 11: a character's page from its toolbar button, Show Item IDs, the
+''' A character's page from its toolbar button, Show Item IDs, the
 ''' achievements tree and its search.
 ''' </summary>
 Public Class CharacterPageTests
@@ -25,7 +25,7 @@ Public Class CharacterPageTests
 
     <Fact>
     Public Sub ToolbarButtonShowsWornGridAndRawFiles()
-        ' Job 7: a toolbar button shows its character's worn items and raw files.
+        ' A toolbar button shows its character's worn items and raw files.
         Dim Folder As String = StartWithAchievements()
         Run(Sub()
                 Main.TabControlCharacter1.SelectedTab = Main.C1WornTabPage
@@ -80,7 +80,7 @@ Public Class CharacterPageTests
 
     <Fact>
     Public Sub ShowItemIDsTogglesTheIDColumns()
-        ' Job 8: Show Item IDs shows the ID columns of the worn grid, and hides them again.
+        ' Show Item IDs shows the ID columns of the worn grid, and hides them again.
         StartWithAchievements()
         Run(Sub()
                 Main.TabControlCharacter1.SelectedTab = Main.C1WornTabPage
@@ -97,7 +97,7 @@ Public Class CharacterPageTests
 
     <Fact>
     Public Sub AchievementsTabBuildsTheTreeAndCollapseAllFoldsIt()
-        ' Job 10: the Achievements tab builds the tree, themes to objectives, with their icons.
+        ' The Achievements tab builds the tree, themes to objectives, with their icons.
         Dim Folder As String = StartWithAchievements()
         Run(Sub()
                 Main.ToolStripButtonCharacter1.PerformClick()
@@ -130,7 +130,7 @@ Public Class CharacterPageTests
 
     <Fact>
     Public Sub SearchAchievementsListsMatchesAndClearSearchEmptiesIt()
-        ' Job 11: a search lists each match's path once; no match says so; Clear search empties it.
+        ' A search lists each match's path once; no match says so; Clear search empties it.
         StartWithAchievements()
         Run(Sub()
                 Main.ToolStripButtonCharacter1.PerformClick()

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 5: the Tools and Help menus - Export/Import Settings and Check for Update.
+''' The Tools and Help menus - Export/Import Settings and Check for Update.
 ''' </summary>
 Public Class SettingsMenuTests
     Implements IDisposable
@@ -30,7 +30,7 @@ Public Class SettingsMenuTests
 
     <Fact>
     Public Sub ExportedSettingsImportBack()
-        ' Job: an exported settings file brings back the folder, setup help choice and characters, and reloads them.
+        ' An exported settings file brings back the folder, setup help choice and characters, and reloads them.
         Dim Folder As String = NewOutputFolder()
         Dim SettingsFile As String = Path.Combine(NewOutputFolder(), "settings.txt")
         SetSettings(Folder, "Ann,Xegony", "Bob,Tunare")
@@ -164,7 +164,7 @@ Public Class SettingsMenuTests
 
     <Fact>
     Public Sub CheckForUpdateMenuTellsEveryOutcome()
-        ' Job: Help › Check for Update answers in every case, then clears its flag.
+        ' Help › Check for Update answers in every case, then clears its flag.
         SetSettings(NewOutputFolder(), "Ann,Xegony")
         Start()
         Dim Shown As List(Of String) = Check(Sub() Main.Check4UpdateToolStripMenuItem.PerformClick(), True)

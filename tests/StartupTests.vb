@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 1 to 3 and 6: the start, the output file folder, the characters, and the settings that a
+''' The start, the output file folder, the characters, and the settings that a
 ''' reload reads again.
 ''' </summary>
 Public Class StartupTests
@@ -31,7 +31,7 @@ Public Class StartupTests
 
     <Fact>
     Public Sub StartLoadsCharactersButtonsFilterListAndItems()
-        ' Job 1: the start reads the settings and every character's files.
+        ' The start reads the settings and every character's files.
         SetSettings(TwoCharacterFolder(), "Alice,Test", "Bob,Tunare")
         Start()
 
@@ -102,7 +102,7 @@ Public Class StartupTests
 
     <Fact>
     Public Sub ChangeFolderFromToolsMenuLoadsTheNewFolder()
-        ' Job 2: Tools › Change Outputfile Folder Location, a folder chosen in the wizard.
+        ' Tools › Change Outputfile Folder Location, a folder chosen in the wizard.
         SetSettings(NewOutputFolder(), "Alice,Test", "Bob,Tunare")
         Start()
         Dim NewFolder As String = TwoCharacterFolder()
@@ -157,7 +157,7 @@ Public Class StartupTests
 
     <Fact>
     Public Sub FirstRunWizardImportsSettingsAndEnds()
-        ' Job 5 from the first-run wizard: an import of exported settings ends the setup as done.
+        ' From the first-run wizard: an import of exported settings ends the setup as done.
         Dim Folder As String = TwoCharacterFolder()
         Dim SettingsFile As String = Path.Combine(Folder, "settings.txt")
         File.WriteAllLines(SettingsFile, {"EQFolderLocation," & Folder, "ShowSetupHelp,False", "CharacterName,Alice", "CharacterServerName,Test", "CharacterName,Bob", "CharacterServerName,Tunare"})
@@ -186,7 +186,7 @@ Public Class StartupTests
 
     <Fact>
     Public Sub AddAndRemoveCharacters()
-        ' Job 3: Tools › Add / Remove Characters saves the list in order, with no gaps, and loads it.
+        ' Tools › Add / Remove Characters saves the list in order, with no gaps, and loads it.
         SetSettings(TwoCharacterFolder(), "Alice,Test", "Carl,Test")
         Start()
         Dim Listed As String = ""

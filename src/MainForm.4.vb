@@ -1,12 +1,9 @@
 Option Explicit On
 Option Strict Off
 Imports System
-Imports EQLib
 Imports System.Drawing.Printing
 Imports System.Drawing.Drawing2D
-Imports System.Data.SQLite
 Imports VB = Microsoft.VisualBasic
-Imports System.Deployment.Application.ApplicationDeployment
 
 
 Partial Public Class MainForm

@@ -1,12 +1,10 @@
 Option Explicit On
 Option Strict Off
-Imports EQLib
 Imports System.Reflection
 Imports System.Drawing.Printing
 Imports System.Drawing.Drawing2D
 Imports System.Windows.Forms
 Imports VB = Microsoft.VisualBasic
-Imports System.Deployment.Application.ApplicationDeployment
 Imports System.Data
 ''' <summary>
 ''' Module members are application-wide shared state. Any form can read or change them, and their

@@ -1,7 +1,6 @@
 Option Explicit On
 Option Strict Off
 Imports System.Windows.Forms
-Imports System.Deployment.Application
 Imports VB = Microsoft.VisualBasic
 Imports System.Drawing
 Module SearchFilterModule

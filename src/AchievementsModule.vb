@@ -53,9 +53,9 @@ Module AchievementsModule
             Dim pretitlecategory As String = "presecondword"
             Dim firstnode As Boolean = False
             Dim nodecounter As Integer = 0
-            Dim maintheme As TreeNode = Nothing
-            Dim secondvatheme As TreeNode = Nothing
-            Dim firstvadetail As TreeNode = Nothing
+            Dim themenode As TreeNode = Nothing
+            Dim categorynode As TreeNode = Nothing
+            Dim achievementnode As TreeNode = Nothing
             Dim iconindex As Integer
             Dim detaillength As Integer
             Dim detailspace As String
@@ -67,7 +67,7 @@ Module AchievementsModule
                 Dim idxtitle As String = AchievementsList(counter).Substring(0, 2)
                 Dim idxtitle3 As String = AchievementsList(counter).Substring(0, 3)
 
-                If idxtitle <> "C" & Chr(9) And idxtitle <> "I" & Chr(9) And idxtitle <> "L" & Chr(9) Then
+                If idxtitle <> "C" & vbTab And idxtitle <> "I" & vbTab And idxtitle <> "L" & vbTab Then
 
                     'populating level 0 and level 1
 
@@ -79,14 +79,14 @@ Module AchievementsModule
                     ' A new root is added only when the theme differs from the previous header, so
                     ' consecutive headers of one theme share a root.
                     If titletheme <> pretitletheme Then
-                        maintheme = MainForm.AchievementsTreeView.Nodes.Add(titletheme.Trim, titletheme.Trim)
+                        themenode = MainForm.AchievementsTreeView.Nodes.Add(titletheme.Trim, titletheme.Trim)
                         pretitletheme = titletheme
                         ' The new root needs a category node of its own, even one of the same name.
                         pretitlecategory = "presecondword"
                     End If
 
                     If titlecategory <> pretitlecategory Then
-                        secondvatheme = maintheme.Nodes.Add(titlecategory.Trim, titlecategory.Trim)
+                        categorynode = themenode.Nodes.Add(titlecategory.Trim, titlecategory.Trim)
                         pretitlecategory = titlecategory
                     End If
 
@@ -103,28 +103,28 @@ Module AchievementsModule
 
                     'determine iconindex
                     Select Case idxtitle
-                        Case "C" & Chr(9)
+                        Case "C" & vbTab
 
                             iconindex = 2
-                        Case "I" & Chr(9)
+                        Case "I" & vbTab
                             iconindex = 3
-                        Case "L" & Chr(9)
+                        Case "L" & vbTab
                             iconindex = 4
                     End Select
 
                     'logic to populate level 2 to x+1 - DETAILS
-                    If idxtitle & Chr(9) = idxtitle3 Then
+                    If idxtitle & vbTab = idxtitle3 Then
                         If firstnode = False Then
                             ' Remove(0, 1) drops the letter and Trim drops the tabs; the result is
                             ' used as both key and text.
-                            Dim leaf1 As TreeNode = firstvadetail.Nodes.Add(AchievementsList(counter).Remove(0, 1).Trim, AchievementsList(counter).Remove(0, 1).Trim, iconindex)
+                            Dim objectivenode As TreeNode = achievementnode.Nodes.Add(AchievementsList(counter).Remove(0, 1).Trim, AchievementsList(counter).Remove(0, 1).Trim, iconindex)
                             ' Keeps the same icon when the node is selected.
-                            leaf1.SelectedImageIndex = leaf1.ImageIndex
+                            objectivenode.SelectedImageIndex = objectivenode.ImageIndex
                         End If
                     Else
-                        ' Needs a header line earlier in the file to have created secondvatheme.
-                        firstvadetail = secondvatheme.Nodes.Add(AchievementsList(counter).Remove(0, 1).Trim, AchievementsList(counter).Remove(0, 1).Trim, iconindex)
-                        firstvadetail.SelectedImageIndex = firstvadetail.ImageIndex
+                        ' Needs a header line earlier in the file to have created categorynode.
+                        achievementnode = categorynode.Nodes.Add(AchievementsList(counter).Remove(0, 1).Trim, AchievementsList(counter).Remove(0, 1).Trim, iconindex)
+                        achievementnode.SelectedImageIndex = achievementnode.ImageIndex
                         firstnode = False
                         nodecounter = nodecounter + 1
                     End If
@@ -151,19 +151,19 @@ Module AchievementsModule
         For Each AchieveLine As String In AchievementsList
             Dim idxtitle As String = AchieveLine.Substring(0, 2)
 
-            If idxtitle <> "C" & Chr(9) And idxtitle <> "I" & Chr(9) And idxtitle <> "L" & Chr(9) Then
+            If idxtitle <> "C" & vbTab And idxtitle <> "I" & vbTab And idxtitle <> "L" & vbTab Then
                 Dim separatorPos As Integer = AchieveLine.IndexOf(":")
                 titletheme = AchieveLine.Substring(0, separatorPos).Trim
                 titlecategory = AchieveLine.Substring(separatorPos + 2).Trim
             Else
                 Dim detail As String = AchieveLine.Remove(0, 1).Trim
-                If idxtitle & Chr(9) = AchieveLine.Substring(0, 3) Then
+                If idxtitle & vbTab = AchieveLine.Substring(0, 3) Then
                     AchieveDataTablePath = titletheme & "\" & titlecategory & "\" & achievement & "\" & detail
                 Else
                     achievement = detail
                     AchieveDataTablePath = titletheme & "\" & titlecategory & "\" & achievement
                 End If
-                AchieveDataTable.Rows.Add(AchieveDataTablePath, detail, If(idxtitle = "C" & Chr(9), 1, 0))
+                AchieveDataTable.Rows.Add(AchieveDataTablePath, detail, If(idxtitle = "C" & vbTab, 1, 0))
             End If
         Next
     End Sub

@@ -182,7 +182,7 @@ Partial Public Class MainForm
         MessageBox.Show("End Call InitialDynamicTree")
     End Sub
 
-    Private Sub AchievementsSearchTextBox__KeyDown(sender As Object, e As EventArgs) Handles AchievementsSearchTextBox.KeyDown
+    Private Sub AchievementsSearchTextBox_KeyDownClearsHint(sender As Object, e As EventArgs) Handles AchievementsSearchTextBox.KeyDown
         ' Any key clears the "Search..." placeholder. Trim also catches it when surrounded by
         ' spaces.
         If Trim(AchievementsSearchTextBox.Text) = "Search..." Then
@@ -191,7 +191,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub AchievementsSearchTextBox__LostFocus(sender As Object, e As EventArgs) Handles AchievementsSearchTextBox.LostFocus
+    Private Sub AchievementsSearchTextBox_LostFocus(sender As Object, e As EventArgs) Handles AchievementsSearchTextBox.LostFocus
         ' An empty or blank box gets the grey placeholder back when focus leaves.
         If Trim(AchievementsSearchTextBox.Text) = "" Then
             AchievementsSearchTextBox.Text = "Search..."

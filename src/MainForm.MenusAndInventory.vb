@@ -5,7 +5,7 @@ Imports System.IO
 Partial Public Class MainForm
     Inherits Form
 
-    Private Sub OpenFileDialogSetEQFolderToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SetEverQuestFolderLocationToolStripMenuItem.Click
+    Private Sub SetEverQuestFolderLocationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SetEverQuestFolderLocationToolStripMenuItem.Click
         ' The wizard text and Cancel caption are set before the check, so they are already in
         ' place when the wizard is used to change the folder.
         SetupWizardDialog1.LabelSetupWizard1Label2.Text = "Use this window to change the setting of the folder for your EverQuest output files.  By default this is your EverQuest folder." & vbCrLf _
@@ -75,7 +75,7 @@ Partial Public Class MainForm
     ''' column per slot. Character 2 has one column per slot, and the radio buttons decide which
     ''' site opens. Each If is tested on every click, so only the column match picks the branch.
     ''' </summary>
-    Private Sub C1WornDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles WornDataGridView.CellContentClick
+    Private Sub WornDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles WornDataGridView.CellContentClick
 
         ' Character 1 layout is item ID, then Lucy link, then Magelo link. For example, an ID in
         ' column 4 puts Lucy in 5 and Magelo in 6, which is why the offsets are -1 and -2.

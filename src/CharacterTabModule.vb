@@ -60,7 +60,7 @@ Module CharacterTabModule
     Private Sub LoadWornDataGridView()
         Dim FilePath As String = EQFolderLocation & "\" & CharacterName(CharacterToShow) & "_" & LCase(CharacterServer(CharacterToShow)) & "-Inventory.txt"
         ' The name and ID columns of augments 1 to 6, as the link and Show Item IDs handlers read them.
-        Dim AugNameColumns() As String = {"DataGridViewTextBoxColumn12", "DataGridViewTextBoxColumn14", "DataGridViewTextBoxColumn16", "ColumnSlot3Augmentation", "ColumnSlot5Augmentation", "ColumnSlot6Augmentation"}
+        Dim AugNameColumns() As String = {"DataGridViewTextBoxColumn12", "DataGridViewTextBoxColumn14", "DataGridViewTextBoxColumn16", "ColumnSlot4Augmentation", "ColumnSlot5Augmentation", "ColumnSlot6Augmentation"}
         Dim AugIDColumns() As String = {"DataGridViewTextBoxColumn13", "DataGridViewTextBoxColumn15", "DataGridViewTextBoxColumn17", "ColumnSlot4ID", "ColumnSlot5ID", "ColumnSlot6ID"}
         Dim SlotRow As DataGridViewRow = Nothing
 

@@ -36,7 +36,7 @@ Partial Class MainForm
     Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents C1Aug3LucyLink As System.Windows.Forms.DataGridViewButtonColumn
     Friend WithEvents C1Aug3MageloLink As System.Windows.Forms.DataGridViewButtonColumn
-    Friend WithEvents ColumnSlot3Augmentation As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot4Augmentation As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ColumnSlot4ID As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents C1Aug4LucyLink As System.Windows.Forms.DataGridViewButtonColumn
     Friend WithEvents C1Aug4MageloLink As System.Windows.Forms.DataGridViewButtonColumn

@@ -70,7 +70,7 @@ Partial Class MainForm
         DataGridViewTextBoxColumn17 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         C1Aug3LucyLink = New System.Windows.Forms.DataGridViewButtonColumn()
         C1Aug3MageloLink = New System.Windows.Forms.DataGridViewButtonColumn()
-        ColumnSlot3Augmentation = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        ColumnSlot4Augmentation = New System.Windows.Forms.DataGridViewTextBoxColumn()
         ColumnSlot4ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
         C1Aug4LucyLink = New System.Windows.Forms.DataGridViewButtonColumn()
         C1Aug4MageloLink = New System.Windows.Forms.DataGridViewButtonColumn()
@@ -357,7 +357,7 @@ Partial Class MainForm
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         WornDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
         WornDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        WornDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {DataGridViewTextBoxColumn7, DataGridViewTextBoxColumn9, DataGridViewTextBoxColumn11, C1LucyItemLink, C1WornMageloItemLink, DataGridViewTextBoxColumn12, DataGridViewTextBoxColumn13, C1Slot1LucyLink, C1WornMageloSlot1Link, DataGridViewTextBoxColumn14, DataGridViewTextBoxColumn15, C1Slot2LucyLink, C1Slot2MageloLink, DataGridViewTextBoxColumn16, DataGridViewTextBoxColumn17, C1Aug3LucyLink, C1Aug3MageloLink, ColumnSlot3Augmentation, ColumnSlot4ID, C1Aug4LucyLink, C1Aug4MageloLink, ColumnSlot5Augmentation, ColumnSlot5ID, C1Aug5LucyLink, C1Aug5MageloLink, ColumnSlot6Augmentation, ColumnSlot6ID, C1Aug6LucyLink, C1Aug6MageloLink})
+        WornDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {DataGridViewTextBoxColumn7, DataGridViewTextBoxColumn9, DataGridViewTextBoxColumn11, C1LucyItemLink, C1WornMageloItemLink, DataGridViewTextBoxColumn12, DataGridViewTextBoxColumn13, C1Slot1LucyLink, C1WornMageloSlot1Link, DataGridViewTextBoxColumn14, DataGridViewTextBoxColumn15, C1Slot2LucyLink, C1Slot2MageloLink, DataGridViewTextBoxColumn16, DataGridViewTextBoxColumn17, C1Aug3LucyLink, C1Aug3MageloLink, ColumnSlot4Augmentation, ColumnSlot4ID, C1Aug4LucyLink, C1Aug4MageloLink, ColumnSlot5Augmentation, ColumnSlot5ID, C1Aug5LucyLink, C1Aug5MageloLink, ColumnSlot6Augmentation, ColumnSlot6ID, C1Aug6LucyLink, C1Aug6MageloLink})
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CByte(0))
@@ -562,17 +562,17 @@ Partial Class MainForm
         C1Aug3MageloLink.Visible = False
         C1Aug3MageloLink.Width = 45
         ' 
-        ' ColumnSlot3Augmentation
+        ' ColumnSlot4Augmentation
         ' 
-        ColumnSlot3Augmentation.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        ColumnSlot4Augmentation.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
         DataGridViewCellStyle13.BackColor = System.Drawing.Color.White
         DataGridViewCellStyle13.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75F)
-        ColumnSlot3Augmentation.DefaultCellStyle = DataGridViewCellStyle13
-        ColumnSlot3Augmentation.HeaderText = "Slot 4 Augmentation"
-        ColumnSlot3Augmentation.Name = "ColumnSlot3Augmentation"
-        ColumnSlot3Augmentation.ReadOnly = True
-        ColumnSlot3Augmentation.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        ColumnSlot3Augmentation.Width = 200
+        ColumnSlot4Augmentation.DefaultCellStyle = DataGridViewCellStyle13
+        ColumnSlot4Augmentation.HeaderText = "Slot 4 Augmentation"
+        ColumnSlot4Augmentation.Name = "ColumnSlot4Augmentation"
+        ColumnSlot4Augmentation.ReadOnly = True
+        ColumnSlot4Augmentation.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        ColumnSlot4Augmentation.Width = 200
         ' 
         ' ColumnSlot4ID
         ' 

@@ -224,13 +224,13 @@ Partial Public Class MainForm
             Process.Start(cellmageloValue)
         End If
 
-        If e.ColumnIndex = WornDataGridView.Columns("ColumnSlot3Augmentation").Index And Not e.RowIndex = -1 And ItemLucyRadioButton.Checked = True Then               'Player 2 Slot 5
+        If e.ColumnIndex = WornDataGridView.Columns("ColumnSlot4Augmentation").Index And Not e.RowIndex = -1 And ItemLucyRadioButton.Checked = True Then               'Player 2 Slot 5
             Dim celllucyValue As String
             celllucyValue = CStr(WornDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex + 1).Value)
             celllucyValue = "https://lucy.allakhazam.com/item.html?id=" & celllucyValue
             Process.Start(celllucyValue)
         End If
-        If e.ColumnIndex = WornDataGridView.Columns("ColumnSlot3Augmentation").Index And Not e.RowIndex = -1 And ItemMageloRadioButton.Checked = True Then
+        If e.ColumnIndex = WornDataGridView.Columns("ColumnSlot4Augmentation").Index And Not e.RowIndex = -1 And ItemMageloRadioButton.Checked = True Then
             Dim cellmageloValue As String
             cellmageloValue = CStr(WornDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex + 1).Value)
             cellmageloValue = "https://eq.magelo.com/item/" & cellmageloValue

@@ -67,7 +67,7 @@ Public Class CharacterPageTests
                 Main.ToolStripButtonCharacter1.PerformClick()
                 Assert.Equal("DataGridViewTextBoxColumn7=Primary|DataGridViewTextBoxColumn9=Blade|DataGridViewTextBoxColumn11=10" &
                               "|DataGridViewTextBoxColumn12=Aug One|DataGridViewTextBoxColumn13=11|DataGridViewTextBoxColumn14=Aug Two|DataGridViewTextBoxColumn15=12" &
-                              "|DataGridViewTextBoxColumn16=Aug Three|DataGridViewTextBoxColumn17=13|ColumnSlot3Augmentation=Aug Four|ColumnSlot4ID=14" &
+                              "|DataGridViewTextBoxColumn16=Aug Three|DataGridViewTextBoxColumn17=13|ColumnSlot4Augmentation=Aug Four|ColumnSlot4ID=14" &
                               "|ColumnSlot5Augmentation=Aug Five|ColumnSlot5ID=15|ColumnSlot6Augmentation=Aug Six|ColumnSlot6ID=16", WornRows())
             End Sub)
         ' A missing file leaves the grid empty.

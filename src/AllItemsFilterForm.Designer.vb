@@ -18,16 +18,6 @@ Partial Class AllItemsFilterForm
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Protected Overrides Property DoubleBuffered As Boolean
-        Get
-            Return MyBase.DoubleBuffered
-        End Get
-        Set(value As Boolean)
-            ' Hands the value on, so the base control styles are set and the buffering takes effect.
-            MyBase.DoubleBuffered = value
-        End Set
-    End Property
-
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.

@@ -234,14 +234,4 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Protected Overrides Property DoubleBuffered As Boolean
-        Get
-            Return MyBase.DoubleBuffered
-        End Get
-        Set(value As Boolean)
-            ' Hands the value on, so the base control styles are set and the buffering takes effect.
-            MyBase.DoubleBuffered = value
-        End Set
-    End Property
-
 End Class
